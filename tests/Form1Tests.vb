@@ -1,0 +1,43 @@
+Public Class Form1Tests
+    ' Opens the window as the program does, types A, B and C, and presses Calculate.
+    Private Shared Function Calculate(a As String, b As String, c As String) As Form1
+        Dim f As New Form1()
+        f.Show()
+        f.Controls("aInput").Text = a
+        f.Controls("bInput").Text = b
+        f.Controls("cInput").Text = c
+        CType(f.Controls("calcButton"), Button).PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateShowsBothRoots()
+        Using f = Calculate("1", "-3", "2")
+            Assert.Equal("2", f.Controls("posOut").Text)
+            Assert.Equal("1", f.Controls("negOut").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsAllFiveBoxes()
+        Using f = Calculate("1", "-3", "2")
+            CType(f.Controls("resetButton"), Button).PerformClick()
+            For Each name In {"aInput", "bInput", "cInput", "posOut", "negOut"}
+                Assert.Equal("", f.Controls(name).Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NegativeDiscriminantShowsNaN()
+        Using f = Calculate("1", "2", "5")
+            Assert.Equal("NaN", f.Controls("posOut").Text)
+            Assert.Equal("NaN", f.Controls("negOut").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBoxThrows()
+        Assert.Throws(Of InvalidCastException)(Sub() Calculate("1", "", "2").Dispose())
+    End Sub
+End Class
