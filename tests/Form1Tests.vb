@@ -10,11 +10,14 @@ Public Class Form1Tests
         Return f
     End Function
 
-    <Fact>
-    Public Sub CalculateShowsBothRoots()
-        Using f = Calculate("1", "-3", "2")
-            Assert.Equal("2", f.Controls("posOut").Text)
-            Assert.Equal("1", f.Controls("negOut").Text)
+    ' The roots of 1, -3, 2; a negative discriminant shows NaN in both boxes.
+    <Theory>
+    <InlineData("1", "-3", "2", "2", "1")>
+    <InlineData("1", "2", "5", "NaN", "NaN")>
+    Public Sub CalculateShowsBothRoots(a As String, b As String, c As String, pos As String, neg As String)
+        Using f = Calculate(a, b, c)
+            Assert.Equal(pos, f.Controls("posOut").Text)
+            Assert.Equal(neg, f.Controls("negOut").Text)
         End Using
     End Sub
 
@@ -25,14 +28,6 @@ Public Class Form1Tests
             For Each name In {"aInput", "bInput", "cInput", "posOut", "negOut"}
                 Assert.Equal("", f.Controls(name).Text)
             Next
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub NegativeDiscriminantShowsNaN()
-        Using f = Calculate("1", "2", "5")
-            Assert.Equal("NaN", f.Controls("posOut").Text)
-            Assert.Equal("NaN", f.Controls("negOut").Text)
         End Using
     End Sub
 
