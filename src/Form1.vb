@@ -18,10 +18,15 @@ Partial Public Class Form1
 #End Region
 
     Private Sub calcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calcButton.Click
-        ' Text is converted to Double; empty or non-numeric input throws. A negative discriminant
-        ' shows NaN. Example: 1, -3, 2 gives 2 here, 1 below.
-        posOut.Text = (-bInput.Text + Sqrt(bInput.Text * bInput.Text - 4 * aInput.Text * cInput.Text)) / (2 * aInput.Text)
-        negOut.Text = (-bInput.Text - Sqrt(bInput.Text * bInput.Text - 4 * aInput.Text * cInput.Text)) / (2 * aInput.Text)
+        ' Text is converted to Double; empty or non-numeric input asks for numbers. A negative
+        ' discriminant shows NaN. Example: 1, -3, 2 gives 2 here, 1 below.
+        Try
+            posOut.Text = (-bInput.Text + Sqrt(bInput.Text * bInput.Text - 4 * aInput.Text * cInput.Text)) / (2 * aInput.Text)
+            negOut.Text = (-bInput.Text - Sqrt(bInput.Text * bInput.Text - 4 * aInput.Text * cInput.Text)) / (2 * aInput.Text)
+        Catch ex As InvalidCastException
+            posOut.Text = "Enter numbers"
+            negOut.Text = ""
+        End Try
     End Sub
 
     Private Sub resetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click

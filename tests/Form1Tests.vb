@@ -10,10 +10,11 @@ Public Class Form1Tests
         Return f
     End Function
 
-    ' The roots of 1, -3, 2; a negative discriminant shows NaN in both boxes.
+    ' The roots of 1, -3, 2; a negative discriminant shows NaN in both boxes; an empty box asks for numbers.
     <Theory>
     <InlineData("1", "-3", "2", "2", "1")>
     <InlineData("1", "2", "5", "NaN", "NaN")>
+    <InlineData("1", "", "2", "Enter numbers", "")>
     Public Sub CalculateShowsBothRoots(a As String, b As String, c As String, pos As String, neg As String)
         Using f = Calculate(a, b, c)
             Assert.Equal(pos, f.Controls("posOut").Text)
@@ -29,10 +30,5 @@ Public Class Form1Tests
                 Assert.Equal("", f.Controls(name).Text)
             Next
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub EmptyBoxThrows()
-        Assert.Throws(Of InvalidCastException)(Sub() Calculate("1", "", "2").Dispose())
     End Sub
 End Class
